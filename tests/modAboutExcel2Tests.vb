@@ -1,7 +1,7 @@
 Public Class modAboutExcel2Tests
 
     ''' <summary>
-    ''' J1: the S-suffix hex literals wrap to the negative codes that Excel's object model takes.
+    ''' The S-suffix hex literals wrap to the negative codes that Excel's object model takes.
     ''' </summary>
     <Fact>
     Public Sub HexConstantsAreExcelsNegativeCodes()
@@ -11,7 +11,7 @@ Public Class modAboutExcel2Tests
     End Sub
 
     ''' <summary>
-    ''' J2: the captions of the "new or running Excel" choice, in order, and the guide that names the first two.
+    ''' The captions of the "new or running Excel" choice, in order, and the guide that names the first two.
     ''' </summary>
     <Fact>
     Public Sub GuideNamesTheFirstTwoCaptions()
